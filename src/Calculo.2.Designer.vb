@@ -1,0 +1,66 @@
+Partial Class Calculo
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnImprimir As System.Windows.Forms.Button
+    Friend WithEvents btnLimpar As System.Windows.Forms.Button
+    Friend WithEvents btnCalcular As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents lblEconomiaAnualValor As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents lblValorDoInversosDeFrequencia As System.Windows.Forms.Label
+    Friend WithEvents lblValorDokWh As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtTempoDeRetornoDeInvestimento As System.Windows.Forms.TextBox
+    Friend WithEvents txtEconomiaAnualValor As System.Windows.Forms.TextBox
+    Friend WithEvents txtEconomiaAnualkWh As System.Windows.Forms.TextBox
+    Friend WithEvents txtValorInversorDeFrequencia As System.Windows.Forms.TextBox
+    Friend WithEvents txtValorkWh As System.Windows.Forms.TextBox
+    Friend WithEvents txtRendimento As System.Windows.Forms.TextBox
+    Friend WithEvents nudVazao_50 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudVazao_60 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudVazao_70 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudVazao_80 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudVazao_90 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents nudVazao_100 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtPotenciaMotor As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtReferencia As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents nudDiasEmOperacao As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cboMoeda As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents cboAplicacao As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lnkAbrir As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkSalvar As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkSalvarComo As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkSalvarComoTexto As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents picTarefasLeftTop As System.Windows.Forms.PictureBox
+    Friend WithEvents picTarefasRightTop As System.Windows.Forms.PictureBox
+    Friend WithEvents picTarefasRightBottom As System.Windows.Forms.PictureBox
+    Friend WithEvents picTarefasLeftBottom As System.Windows.Forms.PictureBox
+    Friend WithEvents picTarefasFundo As System.Windows.Forms.PictureBox
+    Friend WithEvents picTarefasFundoTitulo As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+
+End Class
