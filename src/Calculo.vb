@@ -43,13 +43,13 @@ Partial Public Class Calculo
     ''' </summary>
     Dim NomeArq As String                               'Nome do arquivo do sistema para salvar e comparar a lista de produtos
     Private objCulture As CultureInfo                                               'Variável para definir o padrão de separador decimal
-    Private component_resource_manager As ComponentModel.ComponentResourceManager   'Variável que carrega o Resouce Manager
+    Private component_resource_manager As System.ComponentModel.ComponentResourceManager   'Variável que carrega o Resouce Manager
 
     Public Sub New()
         ' Me.GetType() yields the runtime type, so a control derived from Calculo looks up
         ' resources under its own type name rather than Calculo's. The manager is created before
         ' InitializeComponent, so it already exists while the controls are being built.
-        component_resource_manager = New ComponentModel.ComponentResourceManager(Me.GetType())
+        component_resource_manager = New System.ComponentModel.ComponentResourceManager(Me.GetType())
         InitializeComponent()
     End Sub
 
