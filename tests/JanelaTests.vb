@@ -200,4 +200,40 @@ Public Class JanelaTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TrocaOIdiomaDaJanelaInteira()
+        Executa(Sub(f)
+                    Dim c As Calculo = f.Calculo1
+                    Preenche(c, 1)
+                    f.cboIdioma.SelectedIndex = 1
+                    Assert.Equal("GARRITIX - VFD Calculator", f.Text)
+                    Assert.Equal({"Calculation", "Charts", "Settings", "Contacts"}, {f.lnkCalculo.Text, f.lnkGrafico.Text, f.lnkConfiguracoes.Text, f.lnkContatos.Text})
+                    Assert.Equal({"Calculate", "Annual savings (R$):", "Save as text", "Centrifugal pump - by-pass", "kW"}, {c.btnCalcular.Text, c.lblEconomiaAnualValor.Text, c.lnkSalvarComoTexto.Text, c.cboAplicacao.Text, c.cboUnPotencia.Text})
+                    Assert.Equal({"Company:", "Restore defaults"}, {f.Configuracoes1.Label5.Text, f.Configuracoes1.lnkAbrir.Text})
+                    c.txtValorkWh.Text = "0.50"
+                    c.btnCalcular.PerformClick()
+                    Assert.Equal("41,000.00;20,500.00;0.24", Resultados(c))
+                End Sub)
+        Assert.Equal("The motor efficiency must be a number greater than zero and up to 100.", Responde(DialogResult.OK, Sub(f)
+                                                                                                                               f.Calculo1.txtRendimento.Text = "0"
+                                                                                                                               f.Calculo1.btnCalcular.PerformClick()
+                                                                                                                           End Sub))
+        Executa(Sub(f)
+                    Dim c As Calculo = f.Calculo1
+                    f.cboIdioma.SelectedIndex = 2
+                    Assert.Equal("GARRITIX – Retorno de la Inversión en Convertidores de Frecuencia", f.Text)
+                    Assert.Equal({"Configuración", "Ahorro anual (R$):", "Bomba centrífuga - by-pass", "Empresa:"}, {f.lnkConfiguracoes.Text, c.lblEconomiaAnualValor.Text, c.cboAplicacao.Text, f.Configuracoes1.Label5.Text})
+                    c.cboUnPotencia.SelectedIndex = 1
+                    Assert.Equal("CV", c.cboUnPotencia.Text)
+                    c.txtRendimento.Text = "90"
+                    c.txtValorkWh.Text = "0,50"
+                    c.cboUnPotencia.SelectedIndex = 0
+                    c.btnCalcular.PerformClick()
+                    Assert.Equal("41.000,00;20.500,00;0,24", Resultados(c))
+                    f.cboIdioma.SelectedIndex = 0
+                    Assert.Equal("GARRITIX - Retorno de Investimento em Inversores de Frequência", f.Text)
+                    Assert.Equal({"Cálculo", "Economia anual (R$):", "Bomba centrífuga - by-pass", "Empresa:"}, {f.lnkCalculo.Text, c.lblEconomiaAnualValor.Text, c.cboAplicacao.Text, f.Configuracoes1.Label5.Text})
+                End Sub)
+    End Sub
+
 End Class
