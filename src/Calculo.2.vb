@@ -343,8 +343,8 @@ Partial Public Class Calculo
                 nudVazao_60.Value = CInt(campos(6))
                 nudVazao_50.Value = CInt(campos(7))
                 txtPotenciaMotor.Text = campos(8)
-                ' Only the exact text "True" selects index 0; anything else selects 1.
-                cboUnPotencia.SelectedIndex = CInt(IIf(campos(9).Replace("#", "") = "True", 0, 1))
+                ' The flag that Salvar writes, #TRUE# or #FALSE#, selects index 0 or 1.
+                cboUnPotencia.SelectedIndex = CInt(IIf(CBool(campos(9).Replace("#", "")), 0, 1))
                 txtValorkWh.Text = campos(10)
                 txtValorInversorDeFrequencia.Text = campos(11)
                 txtRendimento.Text = campos(12)

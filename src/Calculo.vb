@@ -41,7 +41,7 @@ Partial Public Class Calculo
     ''' <summary>
     ''' Dim at class level makes this field Private to the control.
     ''' </summary>
-    Dim NomeArq As String                               'Nome do arquivo do sistema para salvar e comparar a lista de produtos
+    Dim NomeArq As String = String.Empty                'Nome do arquivo do sistema para salvar e comparar a lista de produtos
     Private objCulture As CultureInfo                                               'Variável para definir o padrão de separador decimal
     Private component_resource_manager As System.ComponentModel.ComponentResourceManager   'Variável que carrega o Resouce Manager
 
