@@ -10,20 +10,6 @@ Public Class ArquivosTests
         Return Path.Combine(Path.GetTempPath(), "calculo-" & Guid.NewGuid().ToString() & extensao)
     End Function
 
-    Private Shared Sub Preenche(ByVal c As Calculo)
-        c.btnLimpar.PerformClick()
-        c.cboAplicacao.SelectedIndex = 0
-        c.txtReferencia.Text = "Bomba 3"
-        c.txtPotenciaMotor.Text = "10"
-        c.txtRendimento.Text = "90"
-        c.txtValorkWh.Text = "0,50"
-        c.txtValorInversorDeFrequencia.Text = "5000"
-        c.nudDiasEmOperacao.Value = 300
-        For Each n As NumericUpDown In {c.nudVazao_100, c.nudVazao_90, c.nudVazao_80, c.nudVazao_70, c.nudVazao_60, c.nudVazao_50}
-            n.Value = 4
-        Next
-    End Sub
-
     Private Shared Function Abre(ByVal arquivo As String) As String
         Return Responde(DialogResult.OK, Sub(f)
                                              f.Calculo1.OpenFileDialog1.FileName = arquivo
@@ -107,7 +93,8 @@ Public Class ArquivosTests
         Responde(DialogResult.OK, Sub(f)
                                       config.Empresa = "Usina Norte"
                                       config.Telefone = "11 5555-0101"
-                                      Preenche(f.Calculo1)
+                                      Preenche(f.Calculo1, 0)
+                                      f.Calculo1.txtReferencia.Text = "Bomba 3"
                                       f.Calculo1.btnCalcular.PerformClick()
                                       f.Calculo1.SaveFileDialog2.FileName = arquivo
                                       Clica(f.Calculo1.lnkSalvarComoTexto)
@@ -131,7 +118,8 @@ Public Class ArquivosTests
         Dim pasta As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim antes As New HashSet(Of String)(If(Directory.Exists(pasta), Directory.GetFiles(pasta), {}))
         Dim caixas As String = Responde(DialogResult.OK, Sub(f)
-                                                             Preenche(f.Calculo1)
+                                                             Preenche(f.Calculo1, 0)
+                                      f.Calculo1.txtReferencia.Text = "Bomba 3"
                                                              f.Calculo1.txtEconomiaAnualkWh.Text = ""
                                                              f.Calculo1.btnImprimir.PerformClick()
                                                          End Sub)

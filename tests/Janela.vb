@@ -74,6 +74,26 @@ Public Module Janela
     End Function
 
     ''' <summary>
+    ''' Fills Cálculo with the worked example: 10 kW, 90 %, 0,50 a kWh, 5000 for the inverter, 4 hours a day
+    ''' at each flow from 100 to 50 %, 300 days.
+    ''' </summary>
+    Public Sub Preenche(ByVal c As Calculo, ByVal aplicacao As Integer)
+        c.cboAplicacao.SelectedIndex = aplicacao
+        c.cboUnPotencia.SelectedIndex = 0
+        c.txtPotenciaMotor.Text = "10"
+        c.txtRendimento.Text = "90"
+        c.txtValorkWh.Text = "0,50"
+        c.txtValorInversorDeFrequencia.Text = "5000"
+        c.nudDiasEmOperacao.Value = 300
+        For Each n As NumericUpDown In {c.nudVazao_100, c.nudVazao_90, c.nudVazao_80, c.nudVazao_70, c.nudVazao_60, c.nudVazao_50}
+            n.Value = 4
+        Next
+        For Each n As NumericUpDown In {c.nudVazao_40, c.nudVazao_30, c.nudVazao_20, c.nudVazao_10}
+            n.Value = 0
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Clicks a link label as a user does, raising its LinkClicked event.
     ''' </summary>
     Public Sub Clica(ByVal link As LinkLabel)

@@ -6,22 +6,6 @@ Imports System.IO
 <Collection("Janela")>
 Public Class JanelaTests
 
-    Private Sub Preenche(ByVal c As Calculo, ByVal aplicacao As Integer)
-        c.cboAplicacao.SelectedIndex = aplicacao
-        c.cboUnPotencia.SelectedIndex = 0
-        c.txtPotenciaMotor.Text = "10"
-        c.txtRendimento.Text = "90"
-        c.txtValorkWh.Text = "0,50"
-        c.txtValorInversorDeFrequencia.Text = "5000"
-        c.nudDiasEmOperacao.Value = 300
-        For Each n As NumericUpDown In {c.nudVazao_100, c.nudVazao_90, c.nudVazao_80, c.nudVazao_70, c.nudVazao_60, c.nudVazao_50}
-            n.Value = 4
-        Next
-        For Each n As NumericUpDown In {c.nudVazao_40, c.nudVazao_30, c.nudVazao_20, c.nudVazao_10}
-            n.Value = 0
-        Next
-    End Sub
-
     Private Function Resultados(ByVal c As Calculo) As String
         Return c.txtEconomiaAnualkWh.Text & ";" & c.txtEconomiaAnualValor.Text & ";" & c.txtTempoDeRetornoDeInvestimento.Text
     End Function
