@@ -6,8 +6,10 @@ Imports System.IO
 <Collection("Janela")>
 Public Class ArquivosTests
 
+    ' A file in a new, empty folder: Mono's file dialog deadlocks when it is closed while it still
+    ' makes thumbnails of the images in the folder that it shows.
     Private Shared Function Temporario(ByVal extensao As String) As String
-        Return Path.Combine(Path.GetTempPath(), "calculo-" & Guid.NewGuid().ToString() & extensao)
+        Return Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName, "calculo" & extensao)
     End Function
 
     Private Shared Function Abre(ByVal arquivo As String) As String
