@@ -121,7 +121,7 @@ Public Class ArquivosTests
         Dim antes As New HashSet(Of String)(If(Directory.Exists(pasta), Directory.GetFiles(pasta), {}))
         Dim caixas As String = Responde(DialogResult.OK, Sub(f)
                                                              Preenche(f.Calculo1, 0)
-                                      f.Calculo1.txtReferencia.Text = "Bomba 3"
+                                                             f.Calculo1.txtReferencia.Text = "Bomba 3"
                                                              f.Calculo1.txtEconomiaAnualkWh.Text = ""
                                                              f.Calculo1.btnImprimir.PerformClick()
                                                          End Sub)
