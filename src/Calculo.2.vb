@@ -37,9 +37,9 @@ Partial Public Class Calculo
 
             ' Index 0 passes the typed value unchanged, and any other index scales it by 0.736 (10
             ' becomes 7.36). The raw index also goes to Validate.
-            If cboUnPotencia.SelectedIndex = 0 Then 'hp 
+            If cboUnPotencia.SelectedIndex = 0 Then 'kW
                 MotPotFinal = txtPotenciaMotor.Text
-            Else 'kw
+            Else 'cv
                 MotPotFinal = txtPotenciaMotor.Text * 0.736
             End If
 
@@ -52,7 +52,7 @@ Partial Public Class Calculo
             Convert.ToDouble(nudVazao_70.Value), _
             Convert.ToDouble(nudVazao_60.Value), _
             Convert.ToDouble(nudVazao_50.Value) + Convert.ToDouble(nudVazao_40.Value) + Convert.ToDouble(nudVazao_30.Value) + Convert.ToDouble(nudVazao_20.Value) + Convert.ToDouble(nudVazao_10.Value),
-            Convert.ToDouble(nudDiasEmOperacao.Value), cboUnPotencia.SelectedIndex, cboMoeda.SelectedText)
+            Convert.ToDouble(nudDiasEmOperacao.Value), cboUnPotencia.SelectedIndex, cboMoeda.Text)
             ' A non-empty message means the input was rejected. The results are cleared and no
             ' calculation runs.
             If strErro.Length > 0 Then
@@ -215,7 +215,7 @@ Partial Public Class Calculo
             ' Applying resources to the control itself can move it, so its position is saved and
             ' restored.
             Dim ptn As Point = Me.Location
-            component_resource_manager.ApplyResources(Me, culture, objCulture)
+            component_resource_manager.ApplyResources(Me, "$this", objCulture)
             Me.Location = ptn
 
 
@@ -315,8 +315,7 @@ Partial Public Class Calculo
         Dim campos() As String
         Dim linha As String
         Try
-            OpenFileDialog1.ShowDialog()
-            If OpenFileDialog1.FileName.Length > 0 Then
+            If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName.Length > 0 Then
                 ' The name is kept even if reading or parsing fails below.
                 NomeArq = OpenFileDialog1.FileName
                 fsArquivo = New System.IO.FileStream(NomeArq, System.IO.FileMode.Open, System.IO.FileAccess.Read)
@@ -348,13 +347,17 @@ Partial Public Class Calculo
                 txtValorkWh.Text = campos(10)
                 txtValorInversorDeFrequencia.Text = campos(11)
                 txtRendimento.Text = campos(12)
-                ' A file with 13 fields leaves the 40 to 10 % controls at their current values
-                ' rather than zero.
+                ' A file with 13 fields has no 40 to 10 % hours, so those controls are zeroed.
                 If campos.Length > 13 Then
                     nudVazao_40.Value = CInt(campos(13))
                     nudVazao_30.Value = CInt(campos(14))
                     nudVazao_20.Value = CInt(campos(15))
                     nudVazao_10.Value = CInt(campos(16))
+                Else
+                    nudVazao_40.Value = 0
+                    nudVazao_30.Value = 0
+                    nudVazao_20.Value = 0
+                    nudVazao_10.Value = 0
                 End If
                 ' This recalculates so the results match the loaded inputs.
                 btnCalcular_Click(Nothing, Nothing)

@@ -60,13 +60,12 @@ Partial Public Class Calculo
     End Sub
 
     ''' <summary>
-    ''' Sets NomeArq only when the dialog returns a non-empty name, then saves through Salvar.
-    ''' Errors from that write show Salvar's message, not this one.
+    ''' Sets NomeArq only when the dialog is confirmed with a non-empty name, then saves through
+    ''' Salvar. Errors from that write show Salvar's message, not this one.
     ''' </summary>
     Private Sub SalvarComo()
         Try
-            SaveFileDialog1.ShowDialog()
-            If SaveFileDialog1.FileName.Length > 0 Then
+            If SaveFileDialog1.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog1.FileName.Length > 0 Then
                 NomeArq = SaveFileDialog1.FileName
                 Salvar()
             End If
@@ -82,9 +81,7 @@ Partial Public Class Calculo
     ''' </summary>
     Private Sub SalvarComoTexto()
         Try
-            SaveFileDialog2.ShowDialog()
-
-            If SaveFileDialog2.FileName.Length > 0 Then
+            If SaveFileDialog2.ShowDialog() = DialogResult.OK AndAlso SaveFileDialog2.FileName.Length > 0 Then
                 Dim FileStream As New FileStream(SaveFileDialog2.FileName, FileMode.Create, FileAccess.Write)
                 Dim StreamWriter As New StreamWriter(FileStream)
                 StreamWriter.BaseStream.Seek(0, SeekOrigin.Begin)

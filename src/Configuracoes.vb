@@ -16,7 +16,7 @@ Public Class Configuracoes
             Dim intLocation As Point = Me.Location
             ' Atribui o CultureInfo escolhido para qualquer informação localizável
             ' para cada controle no formulário.
-            resources.ApplyResources(Me, culture, CultureInfo)
+            resources.ApplyResources(Me, "$this", CultureInfo)
             ' ApplyResources on the control itself can reset its Location from the resource file,
             ' so the saved position is put back.
             Me.Location = intLocation

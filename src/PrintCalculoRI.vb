@@ -52,7 +52,7 @@ Public Class PrintCalculoRI
             With Dialogo
                 .Document = MyPrintDocument
                 .UseEXDialog = True
-                .ShowDialog()
+                If .ShowDialog() = DialogResult.OK Then .Document.Print()
             End With
         Catch ex As System.Drawing.Printing.InvalidPrinterException
             ' InvalidPrinterException gets the fixed strMensagem_97 text instead of the exception
@@ -142,6 +142,7 @@ Public Class PrintCalculoRI
             ' From here on the left margin is absolute: 95 * 1.44 = 136.8, no longer tied to the
             ' 41 set above.
             mlngLeftMargin = (100 * PxlPerMM_X) - (5 * PxlPerMM_X) 'left margin
+            objfont2.Dispose()
             objfont2 = New Font("Arial", 7)
 
             ' Assigning to an Integer rounds the late-bound result, so 116 + 102 * 1.44 = 262.88
@@ -332,6 +333,9 @@ Public Class PrintCalculoRI
             For intI = 0 To arrStr.Length - 1
                 Relatorio.Graphics.DrawString(arrStr(intI).Replace(Environment.NewLine, "").Replace(Chr(13) & Chr(10), "").Replace(Chr(13), "").Replace(Chr(10), "").ToString, objfont2, Brushes.Black, mlngLeftMargin, intLocal + (72 + (9 * intX) + (9 * intI)) * PxlPerMM_Y, New StringFormat)
             Next
+            objfont.Dispose()
+            objfont2.Dispose()
+            objfont3.Dispose()
 
         Catch ex As System.Drawing.Printing.InvalidPrinterException
             MsgBox(component_resource_manager.GetString("strMensagem_94", objCulture) & ". " & component_resource_manager.GetString("strMensagem_97", objCulture), MsgBoxStyle.Exclamation, frmMain.Text)

@@ -43,6 +43,12 @@ Public Class ArquivosTests
                                                        Clica(f.Calculo1.lnkSalvar)
                                                    End Sub))
         Assert.StartsWith("3,""Ventilador 2"",", File.ReadAllText(arquivo))
+        ' Cancel in Save As keeps the file that the earlier Save As chose as it was.
+        Assert.Equal("Save As", Responde(DialogResult.Cancel, Sub(f)
+                                                                  f.Calculo1.txtReferencia.Text = "Cancelado"
+                                                                  Clica(f.Calculo1.lnkSalvarComo)
+                                                              End Sub))
+        Assert.StartsWith("3,""Ventilador 2"",", File.ReadAllText(arquivo))
         Executa(Sub(f)
                     Dim c As Calculo = f.Calculo1
                     c.btnLimpar.PerformClick()
@@ -57,10 +63,16 @@ Public Class ArquivosTests
                     Assert.Equal({365D, 4D, 4D, 3D, 0D}, {c.nudDiasEmOperacao.Value, c.nudVazao_100.Value, c.nudVazao_60.Value, c.nudVazao_20.Value, c.nudVazao_10.Value})
                     Assert.Equal({"18.781,28", "9.390,64", "0,53"}, {c.txtEconomiaAnualkWh.Text, c.txtEconomiaAnualValor.Text, c.txtTempoDeRetornoDeInvestimento.Text})
                 End Sub)
+        ' Cancel in Open leaves the inputs as they are.
+        Assert.Equal("Open", Responde(DialogResult.Cancel, Sub(f)
+                                                               f.Calculo1.txtReferencia.Text = "Nova"
+                                                               Clica(f.Calculo1.lnkAbrir)
+                                                           End Sub))
+        Assert.Equal("Nova", Executa(Function(f) f.Calculo1.txtReferencia.Text))
     End Sub
 
     <Fact>
-    Public Sub AbreArquivoDe13CamposEMantemAsVazoesDe40A10()
+    Public Sub AbreArquivoDe13CamposEZeraAsVazoesDe40A10()
         Dim arquivo As String = Temporario(".wau")
         File.WriteAllText(arquivo, "1,""Antigo"",""300"",""4"",""4"",""4"",""4"",""4"",""2"",""10"",#FALSE#,""0,50"",""5000"",""90""" & Environment.NewLine)
         Executa(Sub(f)
@@ -72,8 +84,8 @@ Public Class ArquivosTests
                     Dim c As Calculo = f.Calculo1
                     Assert.Equal({1, 1}, {c.cboAplicacao.SelectedIndex, c.cboUnPotencia.SelectedIndex})
                     Assert.Equal({"Antigo", "90"}, {c.txtReferencia.Text, c.txtRendimento.Text})
-                    Assert.Equal({2D, 2D}, {c.nudVazao_50.Value, c.nudVazao_40.Value})
-                    Assert.Equal({"30.176,00", "15.088,00", "0,33"}, {c.txtEconomiaAnualkWh.Text, c.txtEconomiaAnualValor.Text, c.txtTempoDeRetornoDeInvestimento.Text})
+                    Assert.Equal({2D, 0D}, {c.nudVazao_50.Value, c.nudVazao_40.Value})
+                    Assert.Equal({"25.882,67", "12.941,33", "0,39"}, {c.txtEconomiaAnualkWh.Text, c.txtEconomiaAnualValor.Text, c.txtTempoDeRetornoDeInvestimento.Text})
                 End Sub)
     End Sub
 
@@ -115,17 +127,14 @@ Public Class ArquivosTests
         Assert.True(linhas.All(Function(l) l.Length <= 80))
     End Sub
 
-    <Fact>
-    Public Sub ImprimirCalculaEImprimeORelatorioNaImpressora()
+    ''' <summary>
+    ''' Runs the action, answering its print dialog with OK, and returns the text of the PDF that the
+    ''' stand-in printer writes.
+    ''' </summary>
+    Private Shared Function Impresso(ByVal acao As Action(Of frmMain)) As String
         Dim pasta As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim antes As New HashSet(Of String)(If(Directory.Exists(pasta), Directory.GetFiles(pasta), {}))
-        Dim caixas As String = Responde(DialogResult.OK, Sub(f)
-                                                             Preenche(f.Calculo1, 0)
-                                                             f.Calculo1.txtReferencia.Text = "Bomba 3"
-                                                             f.Calculo1.txtEconomiaAnualkWh.Text = ""
-                                                             f.Calculo1.btnImprimir.PerformClick()
-                                                         End Sub)
-        Assert.Equal("Print", caixas)
+        Assert.Equal("Print", Responde(DialogResult.OK, acao))
         Dim novo As String = Nothing
         For espera As Integer = 1 To 300
             novo = If(Directory.Exists(pasta), Directory.GetFiles(pasta, "*.pdf").FirstOrDefault(Function(p) Not antes.Contains(p)), Nothing)
@@ -138,9 +147,27 @@ Public Class ArquivosTests
         texto.Start()
         Dim relatorio As String = texto.StandardOutput.ReadToEnd()
         texto.WaitForExit()
+        ' Mono leaves its hidden "Printing" status forms open after a print confirmed in its dialog.
+        Executa(Sub(f) Application.OpenForms.Cast(Of Form).Where(Function(x) Not x.Visible).ToList().ForEach(Sub(x) x.Dispose()))
+        Return relatorio
+    End Function
+
+    <Fact>
+    Public Sub ImprimirCalculaEImprimeORelatorioNaImpressora()
+        Dim relatorio As String = Impresso(Sub(f)
+                                               Preenche(f.Calculo1, 0)
+                                               f.Calculo1.txtReferencia.Text = "Bomba 3"
+                                               f.Calculo1.txtEconomiaAnualkWh.Text = ""
+                                               f.Calculo1.btnImprimir.PerformClick()
+                                           End Sub)
         For Each parte As String In {"Cálculo de Retorno de Investimento em Inversores de Frequência", "Bomba centrífuga - válvula", "10 kW", "33.533,33", "16.766,67", "0,30", "A economia anual é estimada"}
             Assert.Contains(parte, relatorio)
         Next
+        ' PrintCalculoRI.Imprimir, with its own dialog, prints once the dialog is confirmed.
+        Assert.Contains("Bomba 7", Impresso(Sub(f)
+                                                Dim impressao As New PrintCalculoRI With {.component_resource_manager = New ComponentModel.ComponentResourceManager(GetType(Calculo)), .objCulture = New Globalization.CultureInfo("pt-BR"), .culture = "pt-BR", .Referencia = "Bomba 7"}
+                                                impressao.Imprimir()
+                                            End Sub))
     End Sub
 
 End Class

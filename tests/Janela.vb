@@ -50,8 +50,10 @@ Public Module Janela
     End Sub
 
     ''' <summary>
-    ''' Runs the action on the window, answering each modal box that it opens with the result;
-    ''' returns the texts of the boxes, one a line (a message box's message, else its title).
+    ''' Runs the action on the window, answering each modal box that it opens with the result (OK
+    ''' clicks the box's accept button where it has one, as a user does: Mono's file dialogs return
+    ''' OK only so); returns the texts of the boxes, one a line (a message box's message, else its
+    ''' title).
     ''' </summary>
     Public Function Responde(ByVal resposta As DialogResult, ByVal acao As Action(Of frmMain)) As String
         Return Executa(Function(f)
@@ -62,7 +64,7 @@ Public Module Janela
                                                             If caixa IsNot f AndAlso caixa.Modal Then
                                                                 Dim campo As FieldInfo = caixa.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                                                 textos.Add(If(campo Is Nothing, caixa.Text, CStr(campo.GetValue(caixa))))
-                                                                caixa.DialogResult = resposta
+                                                                If resposta = DialogResult.OK AndAlso caixa.AcceptButton IsNot Nothing Then caixa.AcceptButton.PerformClick() Else caixa.DialogResult = resposta
                                                             End If
                                                         Next
                                                     End Sub
