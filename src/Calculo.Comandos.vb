@@ -23,8 +23,8 @@ Partial Public Class Calculo
             ' Potencia.
             ' Valor do kWh.
 
-            Dim oCriCalcMotHPToKW As CalculoRI
-            oCriCalcMotHPToKW = New CalculoRI
+            Dim oCalculoRI As CalculoRI
+            oCalculoRI = New CalculoRI
 
             Dim MotPotFinal As Double
             ' Validate and every calculation take the 100 to 60 % flow buckets one by one, but the
@@ -32,8 +32,8 @@ Partial Public Class Calculo
             ' alike.
             Dim strErro As String
 
-            Dim strEconomiaAnualkWh As String = String.Empty
-            Dim economiaAnualkWh() As String
+            Dim strResultado As String = String.Empty
+            Dim resultado() As String
 
             ' Index 0 passes the typed value unchanged, and any other index scales it by 0.736 (10
             ' becomes 7.36). The raw index also goes to Validate.
@@ -44,7 +44,7 @@ Partial Public Class Calculo
             End If
 
             ' Validando entradas para o Calculo.
-            strErro = oCriCalcMotHPToKW.Validate(component_resource_manager, objCulture, _
+            strErro = oCalculoRI.Validate(component_resource_manager, objCulture, _
                 MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
             Convert.ToDouble(nudVazao_100.Value), _
             Convert.ToDouble(nudVazao_90.Value), _
@@ -64,7 +64,7 @@ Partial Public Class Calculo
                 ' empty and reading element 1 raises, which the handler below reports.
                 Select Case cboAplicacao.SelectedIndex
                     Case 0
-                        strEconomiaAnualkWh = oCriCalcMotHPToKW.CRI_Inv_X_Valvula(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
+                        strResultado = oCalculoRI.CRI_Inv_X_Valvula(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
                             Convert.ToDouble(nudVazao_100.Value), _
                             Convert.ToDouble(nudVazao_90.Value), _
                             Convert.ToDouble(nudVazao_80.Value), _
@@ -73,7 +73,7 @@ Partial Public Class Calculo
                             Convert.ToDouble(nudVazao_50.Value) + Convert.ToDouble(nudVazao_40.Value) + Convert.ToDouble(nudVazao_30.Value) + Convert.ToDouble(nudVazao_20.Value) + Convert.ToDouble(nudVazao_10.Value),
                             Convert.ToDouble(nudDiasEmOperacao.Value))
                     Case 1
-                        strEconomiaAnualkWh = oCriCalcMotHPToKW.CRI_Inv_X_ByPass(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
+                        strResultado = oCalculoRI.CRI_Inv_X_ByPass(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
                         Convert.ToDouble(nudVazao_100.Value), _
                         Convert.ToDouble(nudVazao_90.Value), _
                         Convert.ToDouble(nudVazao_80.Value), _
@@ -82,7 +82,7 @@ Partial Public Class Calculo
                         Convert.ToDouble(nudVazao_50.Value) + Convert.ToDouble(nudVazao_40.Value) + Convert.ToDouble(nudVazao_30.Value) + Convert.ToDouble(nudVazao_20.Value) + Convert.ToDouble(nudVazao_10.Value),
                         Convert.ToDouble(nudDiasEmOperacao.Value))
                     Case 2
-                        strEconomiaAnualkWh = oCriCalcMotHPToKW.CRI_Inv_X_DamperEntrada(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
+                        strResultado = oCalculoRI.CRI_Inv_X_DamperEntrada(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
                         Convert.ToDouble(nudVazao_100.Value), _
                         Convert.ToDouble(nudVazao_90.Value), _
                         Convert.ToDouble(nudVazao_80.Value), _
@@ -92,7 +92,7 @@ Partial Public Class Calculo
                         Convert.ToDouble(nudDiasEmOperacao.Value))
                     Case 3
 
-                        strEconomiaAnualkWh = oCriCalcMotHPToKW.CRI_Inv_X_DamperSaida(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
+                        strResultado = oCalculoRI.CRI_Inv_X_DamperSaida(MotPotFinal, txtRendimento.Text, txtValorkWh.Text, txtValorInversorDeFrequencia.Text, _
                         Convert.ToDouble(nudVazao_100.Value), _
                         Convert.ToDouble(nudVazao_90.Value), _
                         Convert.ToDouble(nudVazao_80.Value), _
@@ -103,10 +103,10 @@ Partial Public Class Calculo
                 End Select
                 ' The result is three fields split on semicolons: energy saved, money saved, then
                 ' payback time.
-                economiaAnualkWh = strEconomiaAnualkWh.Split(";")
-                txtEconomiaAnualkWh.Text = economiaAnualkWh(0)
-                txtEconomiaAnualValor.Text = economiaAnualkWh(1)
-                txtTempoDeRetornoDeInvestimento.Text = economiaAnualkWh(2)
+                resultado = strResultado.Split(";")
+                txtEconomiaAnualkWh.Text = resultado(0)
+                txtEconomiaAnualValor.Text = resultado(1)
+                txtTempoDeRetornoDeInvestimento.Text = resultado(2)
             End If
         Catch ex As InvalidCastException
         Catch ex As Exception
