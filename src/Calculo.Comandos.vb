@@ -328,7 +328,7 @@ Partial Public Class Calculo
                 Loop
                 srLeitor.Close()
                 ' The first character must be a single digit that is a valid application index.
-                cboAplicacao.SelectedIndex = CInt(linha.Substring(0, 1).ToString())
+                cboAplicacao.SelectedIndex = CInt(linha.Substring(0, 1))
                 ' This drops the first three characters and the last one, and expects quoted,
                 ' comma-separated fields. A field wrapped in # is first turned into a quoted one,
                 ' then each "," boundary becomes a semicolon.

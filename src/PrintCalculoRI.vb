@@ -143,7 +143,7 @@ Public Class PrintCalculoRI
             ' 41 set above.
             mlngLeftMargin = (100 * PxlPerMM_X) - (5 * PxlPerMM_X) 'left margin
             objfont2.Dispose()
-            objfont2 = New Font("Arial", 7)
+            objfont2 = New Font("Arial", mlngBodyFontSize)
 
             ' Assigning to an Integer rounds the late-bound result, so 116 + 102 * 1.44 = 262.88
             ' becomes 263. This is the anchor for the application and reference box.
@@ -323,7 +323,7 @@ Public Class PrintCalculoRI
                 ' The Replace chain strips that leftover line feed and any other break before
                 ' drawing. Line i sits at intLocal + (72 + 9 * i) * 1.44, so i = 2 gives intLocal
                 ' + 129.6.
-                Relatorio.Graphics.DrawString(arrStr(intI).Replace(Environment.NewLine, "").Replace(Chr(13) & Chr(10), "").Replace(Chr(13), "").Replace(Chr(10), "").ToString, objfont2, Brushes.Black, mlngLeftMargin, intLocal + (72 + (9 * intI)) * PxlPerMM_Y, New StringFormat)
+                Relatorio.Graphics.DrawString(arrStr(intI).Replace(Environment.NewLine, "").Replace(Chr(13) & Chr(10), "").Replace(Chr(13), "").Replace(Chr(10), ""), objfont2, Brushes.Black, mlngLeftMargin, intLocal + (72 + (9 * intI)) * PxlPerMM_Y, New StringFormat)
             Next
             ' intX keeps the line count of the first note so the second note starts below it. With
             ' three lines, the second note begins at 72 + 27 = 99 units.
@@ -331,7 +331,7 @@ Public Class PrintCalculoRI
 
             arrStr = StringManipulation.GetTextWithBreakLines(component_resource_manager.GetString("strMensagem_192", objCulture), 110).Split(Environment.NewLine)
             For intI = 0 To arrStr.Length - 1
-                Relatorio.Graphics.DrawString(arrStr(intI).Replace(Environment.NewLine, "").Replace(Chr(13) & Chr(10), "").Replace(Chr(13), "").Replace(Chr(10), "").ToString, objfont2, Brushes.Black, mlngLeftMargin, intLocal + (72 + (9 * intX) + (9 * intI)) * PxlPerMM_Y, New StringFormat)
+                Relatorio.Graphics.DrawString(arrStr(intI).Replace(Environment.NewLine, "").Replace(Chr(13) & Chr(10), "").Replace(Chr(13), "").Replace(Chr(10), ""), objfont2, Brushes.Black, mlngLeftMargin, intLocal + (72 + (9 * intX) + (9 * intI)) * PxlPerMM_Y, New StringFormat)
             Next
             objfont.Dispose()
             objfont2.Dispose()
